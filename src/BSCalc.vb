@@ -195,7 +195,7 @@ Public Class BSCalc
     'Module 211
     Private Sub ExpDate_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExpDate.ValueChanged
 
-        ErrorDate = DateDiff(DateInterval.Day, Today, ExpDate.Value)     'Checks to see if selected date < today
+        ErrorDate = DateDiff(DateInterval.Day, Today, ExpDate.Value.Date)     'Checks to see if selected date < today
         If ErrorDate < 0 Then                                            'If selected date < today then set selected date to today
             ' Setting Value raises ValueChanged again, but the difference is then 0, so it stops.
             ExpDate.Value = Today
