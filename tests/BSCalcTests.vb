@@ -17,6 +17,14 @@ Public Class BSCalcTests
         Return Calc.Controls.Find(Name, True)(0)
     End Function
 
+    Private Sub Click(ByVal Calc As BSCalc, ByVal Name As String)
+        CType(Find(Calc, Name), Button).PerformClick()
+    End Sub
+
+    Private Function Texts(ByVal Calc As BSCalc, ByVal ParamArray Names() As String) As String()
+        Return Names.Select(Function(Name) Find(Calc, Name).Text).ToArray()
+    End Function
+
     Private Function MenuItem(ByVal Calc As BSCalc, ByVal Menu As String, ByVal Item As String) As ToolStripMenuItem
         Return CType(CType(Calc.MainMenuStrip.Items(Menu), ToolStripMenuItem).DropDownItems(Item), ToolStripMenuItem)
     End Function
@@ -25,7 +33,7 @@ Public Class BSCalcTests
     Private Sub FillIn(ByVal Calc As BSCalc, ByVal LSCP As String)
         Find(Calc, "LSPEntry").Text = "50"
         Find(Calc, "HSPEntry").Text = "55"
-        CType(Find(Calc, "UpdateButton"), Button).PerformClick()
+        Click(Calc, "UpdateButton")
         Find(Calc, "LSCPBox").Text = LSCP
         Find(Calc, "HSCPBox").Text = "2.50"
         Find(Calc, "LSPPBox").Text = "1.80"
@@ -35,7 +43,7 @@ Public Class BSCalcTests
 
     'Value at Expiration, Current Price, Days Till Expiration, Reccomendation, Return, Annualized Return
     Private Function Results(ByVal Calc As BSCalc) As String()
-        Return {"Label6", "Label9", "Label11", "Label17", "Label13", "Label15"}.Select(Function(Name) Find(Calc, Name).Text).ToArray()
+        Return Texts(Calc, "Label6", "Label9", "Label11", "Label17", "Label13", "Label15")
     End Function
 #End Region
 
@@ -58,10 +66,10 @@ Public Class BSCalcTests
             Find(Calc, "LSCPBox").Text = "9"
             Find(Calc, "LSPEntry").Text = "50"
             Find(Calc, "HSPEntry").Text = "55"
-            CType(Find(Calc, "UpdateButton"), Button).PerformClick()
+            Click(Calc, "UpdateButton")
             Assert.Equal({"Price of the $50 call", "Price of the $55 call", "Price of the $50 put", "Price of the $55 put"},
-                         {"LSCPLabel", "HSCPLabel", "LSPPLabel", "HSPPLabel"}.Select(Function(Name) Find(Calc, Name).Text))
-            Assert.Equal({"0", "0", "0", "0"}, {"LSCPBox", "HSCPBox", "LSPPBox", "HSPPBox"}.Select(Function(Name) Find(Calc, Name).Text))
+                         Texts(Calc, "LSCPLabel", "HSCPLabel", "LSPPLabel", "HSPPLabel"))
+            Assert.Equal({"0", "0", "0", "0"}, Texts(Calc, "LSCPBox", "HSCPBox", "LSPPBox", "HSPPBox"))
             For Each Name In {"LSCPBox", "HSCPBox", "LSPPBox", "HSPPBox", "LSCPLabel", "HSCPLabel", "LSPPLabel", "HSPPLabel", "Label4"}
                 Assert.True(Find(Calc, Name).Visible, Name)
             Next
@@ -72,7 +80,7 @@ Public Class BSCalcTests
     Public Sub CalculateRecommendsBuyingTheBox()
         Using Calc = OpenCalc()
             FillIn(Calc, "6.00")
-            CType(Find(Calc, "CalcButton"), Button).PerformClick()
+            Click(Calc, "CalcButton")
             Assert.True(Find(Calc, "GroupBox4").Visible)
             Assert.Equal({"$5", "$4.8", "30 Days", "Buy the Box.", "4.17%", "50.735%"}, Results(Calc))
         End Using
@@ -84,16 +92,16 @@ Public Class BSCalcTests
             'An empty box changes nothing
             FillIn(Calc, "")
             Dim Before = Results(Calc)
-            CType(Find(Calc, "CalcButton"), Button).PerformClick()
+            Click(Calc, "CalcButton")
             Assert.False(Find(Calc, "GroupBox4").Visible)
             Assert.Equal(Before, Results(Calc))
 
             FillIn(Calc, "7.00")
-            CType(Find(Calc, "CalcButton"), Button).PerformClick()
+            Click(Calc, "CalcButton")
             Assert.Equal({"$5", "$5.8", "30 Days", "Sell the box.", "13.79%", "167.778333333333%"}, Results(Calc))
 
             FillIn(Calc, "6.20")
-            CType(Find(Calc, "CalcButton"), Button).PerformClick()
+            Click(Calc, "CalcButton")
             Assert.Equal({"$5", "$5", "30 Days", "No Box available.", "", ""}, Results(Calc))
         End Using
     End Sub
@@ -113,15 +121,13 @@ Public Class BSCalcTests
     Public Sub ClearFormResetsTheForm()
         Using Calc = OpenCalc()
             FillIn(Calc, "6.00")
-            CType(Find(Calc, "CalcButton"), Button).PerformClick()
-            CType(Find(Calc, "ClearForm"), Button).PerformClick()
-            Assert.Equal({"", "", "", "", "", "", "", ""}, {"LSPEntry", "HSPEntry"}.Select(Function(Name) Find(Calc, Name).Text).Concat(Results(Calc)))
+            Click(Calc, "CalcButton")
+            Click(Calc, "ClearForm")
+            Assert.Equal({"", "", "", "", "", "", "", ""}, Texts(Calc, "LSPEntry", "HSPEntry").Concat(Results(Calc)))
             For Each Name In {"LSCPLabel", "HSCPLabel", "LSPPLabel", "HSPPLabel"}
                 Assert.False(Find(Calc, Name).Visible, Name)
             Next
-            For Each Name In {"LSCPBox", "HSCPBox", "LSPPBox", "HSPPBox"}
-                Assert.Equal("Enter Strikes First", Find(Calc, Name).Text)
-            Next
+            Assert.Equal(Enumerable.Repeat("Enter Strikes First", 4), Texts(Calc, "LSCPBox", "HSCPBox", "LSPPBox", "HSPPBox"))
             Assert.Equal(Today, CType(Find(Calc, "ExpDate"), DateTimePicker).Value)
         End Using
     End Sub
