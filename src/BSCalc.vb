@@ -111,29 +111,28 @@ Public Class BSCalc
         'This module does the calculations
 
         'Ensures that all boxes are properly filled in
-        If LSPEntry.Text = "" Then
+        If Not IsNumeric(LSPEntry.Text) Then
             Exit Sub
         End If
-        If HSPEntry.Text = "" Then
+        If Not IsNumeric(HSPEntry.Text) Then
             Exit Sub
         End If
-        If HSCPBox.Text = "" Then
+        If Not IsNumeric(HSCPBox.Text) Then
             Exit Sub
         End If
-        If HSPPBox.Text = "" Then
+        If Not IsNumeric(HSPPBox.Text) Then
             Exit Sub
         End If
-        If LSCPBox.Text = "" Then
+        If Not IsNumeric(LSCPBox.Text) Then
             Exit Sub
         End If
-        If LSPPBox.Text = "" Then
+        If Not IsNumeric(LSPPBox.Text) Then
             Exit Sub
         End If
 
 
         GroupBox4.Visible = True                           'Makes the output visible
-        ' The text is converted implicitly to Double, so text that is not a number throws. The
-        ' checks above catch only empty boxes.
+        ' The checks above let only numbers reach the implicit conversion to Double.
         LSP = LSPEntry.Text                                'Sets the lower strike price
         HSP = HSPEntry.Text                                'Sets the higher strike price
 

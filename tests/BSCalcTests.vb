@@ -89,9 +89,15 @@ Public Class BSCalcTests
     <Fact>
     Public Sub CalculateSellExactMatchAndEmptyBox()
         Using Calc = OpenCalc()
-            'An empty box changes nothing
-            FillIn(Calc, "")
+            'Prices still reading "Enter Strikes First", a strike that is not a number or an empty box change nothing
+            Find(Calc, "LSPEntry").Text = "50"
+            Find(Calc, "HSPEntry").Text = "55"
             Dim Before = Results(Calc)
+            Click(Calc, "CalcButton")
+            FillIn(Calc, "6.00")
+            Find(Calc, "HSPEntry").Text = "55a"
+            Click(Calc, "CalcButton")
+            FillIn(Calc, "")
             Click(Calc, "CalcButton")
             Assert.False(Find(Calc, "GroupBox4").Visible)
             Assert.Equal(Before, Results(Calc))
