@@ -33,17 +33,14 @@ Public Class BSCalc
 
 #Region "Modules"
 
-    'Module 111
     Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
         MsgBox("Written By Jane Doe of tradertools.example")
     End Sub
 
-    'Module 112
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         Me.Close()
     End Sub
 
-    'Module 113
     'This module proceeds the user to the selection of the Call and Put Prices
     Private Sub UpdateButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateButton.Click
 
@@ -77,7 +74,6 @@ Public Class BSCalc
 
     End Sub
 
-    'Module 115
     'This module is used on the clear button which resets the form
     Private Sub ClearForm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearForm.Click
 
@@ -105,7 +101,6 @@ Public Class BSCalc
 
     End Sub
 
-    'Module 116
     Private Sub CalcButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalcButton.Click
 
         'This module does the calculations
@@ -191,7 +186,6 @@ Public Class BSCalc
 
     End Sub
 
-    'Module 211
     Private Sub ExpDate_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExpDate.ValueChanged
 
         ErrorDate = DateDiff(DateInterval.Day, Today, ExpDate.Value.Date)     'Checks to see if selected date < today
@@ -203,7 +197,6 @@ Public Class BSCalc
 
     End Sub
 
-    'Module 212
     'Initilization of the program
     Private Sub BSCalc_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Price inputs stay hidden until Proceed, and results stay hidden until Calculate.
@@ -219,7 +212,6 @@ Public Class BSCalc
         HSPPBox.Visible = False
     End Sub
 
-    'Module 213
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         LinkLabel1.LinkVisited = True
         System.Diagnostics.Process.Start("http://www.tradertools.example")
