@@ -28,7 +28,6 @@ Public Class BSCalc
     Dim ValueAtEx As Double = 0
     Dim ErrorDate As Integer
     Dim PR As Double            'Profit Ratio
-    Dim ZZZ As Double
 #End Region
 
 #Region "Modules"
